@@ -56,9 +56,17 @@ Module Ui
         Return text
     End Function
 
-    ''' <summary>Opens Register from Splash's "Try it FREE!!" button and runs check on it.</summary>
+    ''' <summary>Opens Register from Splash's "Try it FREE!!" button and runs check on it.
+    ''' Splash leaves the closed dialog undisposed, so it is disposed here while Splash still owns it:
+    ''' Mono's finalizer would lay it out again with freed fonts and end the run.</summary>
     Public Sub InRegister(ByVal splash As Splash, ByVal check As Action(Of Register))
-        Assert.True(OnModal(Sub() splash.btnregisterdemo.PerformClick(), Function(f) TypeOf f Is Register, Sub(f) check(DirectCast(f, Register))))
+        Dim shown As Register = Nothing
+        Assert.True(OnModal(Sub() splash.btnregisterdemo.PerformClick(), Function(f) TypeOf f Is Register,
+                            Sub(f)
+                                shown = DirectCast(f, Register)
+                                check(shown)
+                            End Sub))
+        shown.Dispose()
     End Sub
 
     Public Sub Pump()
