@@ -27,7 +27,7 @@ Partial Class Register
     Friend WithEvents txtphone As System.Windows.Forms.TextBox
     Friend WithEvents txtemail As System.Windows.Forms.TextBox
     Friend WithEvents txtpassword As System.Windows.Forms.TextBox
-    Friend WithEvents brncancel As System.Windows.Forms.Button
+    Friend WithEvents btncancel As System.Windows.Forms.Button
     Friend WithEvents btngo As System.Windows.Forms.Button
     Friend WithEvents btncloseit As System.Windows.Forms.Button
     Friend WithEvents ErrorProvider1 As System.Windows.Forms.ErrorProvider
@@ -48,7 +48,7 @@ Partial Class Register
         Me.txtphone = New System.Windows.Forms.TextBox
         Me.txtemail = New System.Windows.Forms.TextBox
         Me.txtpassword = New System.Windows.Forms.TextBox
-        Me.brncancel = New System.Windows.Forms.Button
+        Me.btncancel = New System.Windows.Forms.Button
         Me.btngo = New System.Windows.Forms.Button
         Me.btncloseit = New System.Windows.Forms.Button
         Me.ErrorProvider1 = New System.Windows.Forms.ErrorProvider
@@ -170,16 +170,16 @@ Partial Class Register
         Me.txtpassword.TabIndex = 10
         Me.txtpassword.Text = ""
         '
-        'brncancel
+        'btncancel
         '
-        Me.brncancel.CausesValidation = False
-        Me.brncancel.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.brncancel.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.brncancel.Location = New System.Drawing.Point(72, 200)
-        Me.brncancel.Name = "brncancel"
-        Me.brncancel.Size = New System.Drawing.Size(64, 20)
-        Me.brncancel.TabIndex = 11
-        Me.brncancel.Text = "&Cancel"
+        Me.btncancel.CausesValidation = False
+        Me.btncancel.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.btncancel.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.btncancel.Location = New System.Drawing.Point(72, 200)
+        Me.btncancel.Name = "btncancel"
+        Me.btncancel.Size = New System.Drawing.Size(64, 20)
+        Me.btncancel.TabIndex = 11
+        Me.btncancel.Text = "&Cancel"
         '
         'btngo
         '
@@ -239,12 +239,12 @@ Partial Class Register
         Me.AcceptButton = Me.btngo
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.BackColor = System.Drawing.Color.White
-        Me.CancelButton = Me.brncancel
+        Me.CancelButton = Me.btncancel
         Me.ClientSize = New System.Drawing.Size(310, 270)
         Me.ControlBox = False
         Me.Controls.Add(Me.Label5)
         Me.Controls.Add(Me.btncloseit)
-        Me.Controls.Add(Me.brncancel)
+        Me.Controls.Add(Me.btncancel)
         Me.Controls.Add(Me.btngo)
         Me.Controls.Add(Me.txtpassword)
         Me.Controls.Add(Me.txtemail)

@@ -44,10 +44,10 @@ Public Class Register
     End Sub
 
     ''' <summary>
-    ''' brncancel has CausesValidation False, so moving to it from an empty field does not run the
+    ''' btncancel has CausesValidation False, so moving to it from an empty field does not run the
     ''' Validating handlers.
     ''' </summary>
-    Private Sub brncancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles brncancel.Click
+    Private Sub btncancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btncancel.Click
         Me.Close()
     End Sub
 

@@ -19,7 +19,7 @@ Partial Class Splash
     'Do not modify it using the code editor.
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents btngo As System.Windows.Forms.Button
-    Friend WithEvents brncancel As System.Windows.Forms.Button
+    Friend WithEvents btncancel As System.Windows.Forms.Button
     Friend WithEvents btncloseit As System.Windows.Forms.Button
     Friend WithEvents SqlDataAdapter1 As System.Data.SqlClient.SqlDataAdapter
     Friend WithEvents btnregisterdemo As System.Windows.Forms.Button
@@ -57,7 +57,7 @@ Partial Class Splash
         Me.SqlDataAdapter1 = New System.Data.SqlClient.SqlDataAdapter
         Me.Panel1 = New System.Windows.Forms.Panel
         Me.btnregisterdemo = New System.Windows.Forms.Button
-        Me.brncancel = New System.Windows.Forms.Button
+        Me.btncancel = New System.Windows.Forms.Button
         Me.btngo = New System.Windows.Forms.Button
         Me.Label1 = New System.Windows.Forms.Label
         Me.lblcdkey = New System.Windows.Forms.Label
@@ -185,7 +185,7 @@ Partial Class Splash
         'Panel1
         '
         Me.Panel1.Controls.Add(Me.btnregisterdemo)
-        Me.Panel1.Controls.Add(Me.brncancel)
+        Me.Panel1.Controls.Add(Me.btncancel)
         Me.Panel1.Controls.Add(Me.btngo)
         Me.Panel1.Controls.Add(Me.Label1)
         Me.Panel1.Controls.Add(Me.lblcdkey)
@@ -208,14 +208,14 @@ Partial Class Splash
         Me.btnregisterdemo.TabIndex = 9
         Me.btnregisterdemo.Text = "Don't have a Key. Try it FREE!!"
         '
-        'brncancel
+        'btncancel
         '
-        Me.brncancel.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.brncancel.Location = New System.Drawing.Point(211, 88)
-        Me.brncancel.Name = "brncancel"
-        Me.brncancel.Size = New System.Drawing.Size(64, 20)
-        Me.brncancel.TabIndex = 7
-        Me.brncancel.Text = "&Cancel"
+        Me.btncancel.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.btncancel.Location = New System.Drawing.Point(211, 88)
+        Me.btncancel.Name = "btncancel"
+        Me.btncancel.Size = New System.Drawing.Size(64, 20)
+        Me.btncancel.TabIndex = 7
+        Me.btncancel.Text = "&Cancel"
         '
         'btngo
         '

@@ -193,7 +193,7 @@ Public Class Splash
     Private Sub btnclose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnclose.Click
         Me.Close()
     End Sub
-    Private Sub brncancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles brncancel.Click
+    Private Sub btncancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btncancel.Click
         Me.Close()
     End Sub
 

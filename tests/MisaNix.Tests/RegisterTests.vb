@@ -63,7 +63,7 @@ Public Class RegisterTests
 
     <Fact>
     Public Sub CancelAndXCloseRegister()
-        For Each button As Func(Of Register, Button) In {Function(r As Register) r.brncancel, Function(r As Register) r.btncloseit}
+        For Each button As Func(Of Register, Button) In {Function(r As Register) r.btncancel, Function(r As Register) r.btncloseit}
             Dim closed As Boolean = False
             InRegister(splash,
                 Sub(r)

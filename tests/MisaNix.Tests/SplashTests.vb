@@ -87,7 +87,7 @@ Public Class SplashTests
     Public Sub CancelXAndCloseCloseSplash()
         MakeLicenseKey()
         Start()
-        splash.brncancel.PerformClick()
+        splash.btncancel.PerformClick()
         Assert.True(splash.IsDisposed)
 
         splash = New Splash
