@@ -17,7 +17,7 @@ Partial Class Register
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.
     'Do not modify it using the code editor.
-    Friend WithEvents lblcdkey As System.Windows.Forms.Label
+    Friend WithEvents lblfirstname As System.Windows.Forms.Label
     Friend WithEvents txtfirstname As System.Windows.Forms.TextBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
@@ -38,7 +38,7 @@ Partial Class Register
     Friend WithEvents ErrorProvider5 As System.Windows.Forms.ErrorProvider
 
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
-        Me.lblcdkey = New System.Windows.Forms.Label
+        Me.lblfirstname = New System.Windows.Forms.Label
         Me.txtfirstname = New System.Windows.Forms.TextBox
         Me.Label1 = New System.Windows.Forms.Label
         Me.Label2 = New System.Windows.Forms.Label
@@ -59,15 +59,15 @@ Partial Class Register
         Me.ErrorProvider5 = New System.Windows.Forms.ErrorProvider
         Me.SuspendLayout()
         '
-        'lblcdkey
+        'lblfirstname
         '
-        Me.lblcdkey.Font = New System.Drawing.Font("Tahoma", 10.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblcdkey.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.lblcdkey.Location = New System.Drawing.Point(16, 24)
-        Me.lblcdkey.Name = "lblcdkey"
-        Me.lblcdkey.Size = New System.Drawing.Size(80, 16)
-        Me.lblcdkey.TabIndex = 1
-        Me.lblcdkey.Text = "First Name"
+        Me.lblfirstname.Font = New System.Drawing.Font("Tahoma", 10.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblfirstname.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.lblfirstname.Location = New System.Drawing.Point(16, 24)
+        Me.lblfirstname.Name = "lblfirstname"
+        Me.lblfirstname.Size = New System.Drawing.Size(80, 16)
+        Me.lblfirstname.TabIndex = 1
+        Me.lblfirstname.Text = "First Name"
         '
         'txtfirstname
         '
@@ -254,7 +254,7 @@ Partial Class Register
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.Label1)
-        Me.Controls.Add(Me.lblcdkey)
+        Me.Controls.Add(Me.lblfirstname)
         Me.Controls.Add(Me.txtfirstname)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.Name = "Register"
