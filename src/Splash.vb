@@ -76,9 +76,9 @@ Public Class Splash
             Else
                 Panel2.Visible = True
                 lblmessage.Text = "Loading........."
-                Dim dostuff As New localhost1.Licensing
+                Dim TryLicense As New localhost1.Licensing
 
-                If dostuff.CheckClientID(k.GetValue("ClientID")) Then
+                If TryLicense.CheckClientID(k.GetValue("ClientID")) Then
                     AllGood = True
 
                     Timer1.Interval = 25
@@ -158,19 +158,19 @@ Public Class Splash
         Panel2.Visible = True
         lblmessage.Text = "Verifying Keycode..."
 
-        Dim dostuff As New localhost1.Licensing
+        Dim TryLicense As New localhost1.Licensing
 
         ' The parts are joined with dashes, so five 4-character parts make a 24-character key. A
         ' reply of "0" means rejected.
-        Dim DLData As String = dostuff.ValidateCDKey(txtcdkey1.Text & "-" & txtcdkey2.Text & "-" & txtcdkey3.Text & "-" & txtcdkey4.Text & "-" & txtcdkey5.Text)
+        Dim ClientID As String = TryLicense.ValidateCDKey(txtcdkey1.Text & "-" & txtcdkey2.Text & "-" & txtcdkey3.Text & "-" & txtcdkey4.Text & "-" & txtcdkey5.Text)
 
-        If DLData <> "0" Then
+        If ClientID <> "0" Then
             Me.Height = 168
             'Save Client ID
             Dim k As RegistryKey
             k = Registry.CurrentUser.OpenSubKey("SOFTWARE\MisaNix\License", True)
             ' The License subkey must already exist, and the reply must convert to an Integer.
-            k.SetValue("ClientID", CInt(DLData))
+            k.SetValue("ClientID", CInt(ClientID))
 
             Timer1.Interval = 25
 
@@ -223,11 +223,11 @@ Public Class Splash
     Private Sub btnregisterdemo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnregisterdemo.Click
         ' Register Form
 
-        Dim dodemo As New Register
+        Dim RegisterForm As New Register
 
-        dodemo.ShowDialog(Me)
+        RegisterForm.ShowDialog(Me)
 
 
-        dodemo = Nothing
+        RegisterForm = Nothing
     End Sub
 End Class
