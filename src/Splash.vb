@@ -56,8 +56,6 @@ Public Class Splash
         AddHandler txtcdkey4.TextChanged, AddressOf TabOver
         AddHandler txtcdkey5.TextChanged, AddressOf TabOver
 
-        Dim Valid As Boolean = False
-
         Try
             Dim k As RegistryKey
             k = Registry.CurrentUser.OpenSubKey("SOFTWARE\MisaNix\License", True)
