@@ -87,7 +87,7 @@ Public Class Register
             End If
             ' The service takes email and password before phone.
             CustomerID = TryLicense.AddCustomer(Me.txtfirstname.Text, Me.txtlastname.Text, Me.txtemail.Text, Me.txtpassword.Text, Me.txtphone.Text)
-            If CustomerID <> "0" Then
+            If CustomerID <> 0 Then
                 Dim RegKey As Microsoft.Win32.RegistryKey
                 ' The License subkey must already exist under HKEY_CURRENT_USER and be opened
                 ' writable. Otherwise SetValue below fails into the Catch.
