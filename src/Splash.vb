@@ -224,7 +224,7 @@ Public Class Splash
         Dim RegisterForm As New Register
 
         RegisterForm.ShowDialog(Me)
-
+        RegisterForm.Dispose()
 
         RegisterForm = Nothing
     End Sub

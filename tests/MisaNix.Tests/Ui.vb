@@ -56,9 +56,9 @@ Module Ui
         Return text
     End Function
 
-    ''' <summary>Opens Register from Splash's "Try it FREE!!" button and runs check on it.
-    ''' Splash leaves the closed dialog undisposed, so it is disposed here while Splash still owns it:
-    ''' Mono's finalizer would lay it out again with freed fonts and end the run.</summary>
+    ''' <summary>Opens Register from Splash's "Try it FREE!!" button and runs check on it. Splash must
+    ''' dispose the closed dialog: left to Mono's finalizer, it lays out Splash again with freed fonts
+    ''' and ends the program.</summary>
     Public Sub InRegister(ByVal splash As Splash, ByVal check As Action(Of Register))
         Dim shown As Register = Nothing
         Assert.True(OnModal(Sub() splash.btnregisterdemo.PerformClick(), Function(f) TypeOf f Is Register,
@@ -66,7 +66,7 @@ Module Ui
                                 shown = DirectCast(f, Register)
                                 check(shown)
                             End Sub))
-        shown.Dispose()
+        Assert.True(shown.IsDisposed)
     End Sub
 
     Public Sub Pump()
